@@ -1,0 +1,4 @@
+Partial Class addressbook_importsuccess
+    Inherits System.Web.UI.Page
+
+End Class
