@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeFile="importsuccess.aspx.vb" Inherits="addressbook_importsuccess" EnableEventValidation="true" EnableViewStateMac="true" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="importsuccess.aspx.vb" Inherits="addressbook_importsuccess" EnableEventValidation="true" EnableViewStateMac="true" ViewStateEncryptionMode="Always" %>
 
 <!DOCTYPE html>
 
